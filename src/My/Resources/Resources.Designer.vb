@@ -1,3 +1,8 @@
+Option Strict On
+Option Explicit On
+
+Imports System
+
 Namespace My.Resources
     
     '''<summary>
@@ -292,6 +297,16 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
+        Friend ReadOnly Property MzUtLogo47() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MzUtLogo47", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
         Friend ReadOnly Property Padlock_Opened() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("Padlock Opened", resourceCulture)
@@ -345,6 +360,16 @@ Namespace My.Resources
         Friend ReadOnly Property Registry() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("Registry", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property rodos() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("rodos", resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
