@@ -39,6 +39,27 @@ Module Check
         If Not Object.Equals(expected, actual) Then Throw New Exception(what & ": expected <" & Convert.ToString(expected) & "> but was <" & Convert.ToString(actual) & ">")
     End Sub
 
+    ''' <summary>
+    ''' A value as it stands in Mono's registry files: read in a new application domain, since the
+    ''' registry this process has opened keeps its keys and does not see other processes' writes.
+    ''' </summary>
+    Function StoredValue(ByVal key As String, ByVal name As String) As Object
+        Dim domain As AppDomain = AppDomain.CreateDomain("registry")
+        Try
+            domain.SetData("key", key)
+            domain.SetData("name", name)
+            domain.DoCallBack(AddressOf ReadStoredValue)
+            Return domain.GetData("value")
+        Finally
+            AppDomain.Unload(domain)
+        End Try
+    End Function
+
+    Private Sub ReadStoredValue()
+        Dim domain As AppDomain = AppDomain.CurrentDomain
+        domain.SetData("value", Registry.GetValue(CStr(domain.GetData("key")), CStr(domain.GetData("name")), Nothing))
+    End Sub
+
     ''' <summary>The main form, created and shown as the program does it, past its first-run prompt.</summary>
     Function ShowMainForm() As MzUltimateTweaker.Form1
         Registry.SetValue("HKEY_CURRENT_USER\Software\Gartalin Ultimate Tools\MzUltimateTweaker", "FormValue", "1")

@@ -396,7 +396,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub BackgroundWorker1_EndWork() Handles BackgroundWorker1.RunWorkerCompleted
+    Private Sub BackgroundWorker1_EndWork(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         If e.[Error] IsNot Nothing Then
             MessageBoxEx.MessageBoxEx("Download error!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         ElseIf e.Cancelled = True Then

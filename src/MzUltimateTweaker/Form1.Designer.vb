@@ -331,6 +331,8 @@ Partial Class Form1
         Me.KryptonLinkLabel2 = New ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
         Me.KryptonLinkLabel1 = New ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
         Me.KryptonManager1 = New ComponentFactory.Krypton.Toolkit.KryptonManager(Me.components)
+        Me.KryptonPalette5 = New ComponentFactory.Krypton.Toolkit.KryptonPalette(Me.components)
+        Me.Funtime2 = New System.Windows.Forms.Timer(Me.components)
         Me.KryptonPanel1 = New ComponentFactory.Krypton.Toolkit.KryptonPanel
         Me.PictureBox2 = New System.Windows.Forms.PictureBox
         Me.KryptonLabel2 = New ComponentFactory.Krypton.Toolkit.KryptonLabel
@@ -840,5 +842,7 @@ Partial Class Form1
     Friend WithEvents KryptonLabel3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents KryptonLabel7 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
+    Friend WithEvents KryptonPalette5 As ComponentFactory.Krypton.Toolkit.KryptonPalette
+    Friend WithEvents Funtime2 As System.Windows.Forms.Timer
 End Class
 End Namespace

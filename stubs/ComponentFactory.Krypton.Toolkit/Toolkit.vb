@@ -88,6 +88,29 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Sub
     End Class
 
+    ''' <summary>A palette component: the button styles' back images.</summary>
+    Public Class KryptonPalette
+        Inherits Component
+
+        Public Sub New(ByVal container As IContainer)
+            container.Add(Me)
+        End Sub
+
+        Public ReadOnly Property ButtonStyles() As New PaletteButtonStyles
+    End Class
+
+    Public Class PaletteButtonStyles
+        Public ReadOnly Property ButtonSplitAlternate() As New PaletteButtonStyle
+    End Class
+
+    Public Class PaletteButtonStyle
+        Public ReadOnly Property Back() As New PaletteBack
+    End Class
+
+    Public Class PaletteBack
+        Public Property Image() As Image
+    End Class
+
     Public Class KryptonPanel
         Inherits Panel
         Implements ISupportInitialize
