@@ -22,7 +22,7 @@ Partial Public Class Form1
     ''' </summary>
     Dim chekakia As Boolean
 
-    Private Sub FormMeShown()
+    Private Sub FormMeShown() Handles Me.Shown
         'first time msgbox
         Try
 
@@ -46,7 +46,7 @@ Partial Public Class Form1
     ' ################################################
 
 #Region " PAGES-AUTO IO OPTIONS "
-    Private Sub kryptoncheckbox10_IoPage() 'Paging Executive IO Page Limit'
+    Private Sub kryptoncheckbox10_IoPage() Handles kryptoncheckbox10.CheckedChanged 'Paging Executive IO Page Limit'
         If Me.kryptoncheckbox10.Checked Then
             Me.ComboBox2.Enabled = True
             Me.TextBox1.Enabled = True
@@ -81,7 +81,7 @@ Partial Public Class Form1
     ''' Index 5 clears the box, which is then written as 0. Every listed index also ticks
     ''' kryptoncheckbox10.
     ''' </summary>
-    Private Sub ComboBox2_IoOptions() 'Paging Executive IO Page Limit'
+    Private Sub ComboBox2_IoOptions() Handles ComboBox2.SelectedIndexChanged 'Paging Executive IO Page Limit'
         If Me.ComboBox2.SelectedIndex = 0 Then
             Me.kryptoncheckbox10.Checked = True
             Me.TextBox1.Text = "4096"
@@ -117,7 +117,7 @@ Partial Public Class Form1
     ''' Applies the same empty-means-0 rule as the checkbox and combo handlers, so typed edits reach
     ''' the registry only while the box is ticked.
     ''' </summary>
-    Private Sub TextBox1_IoText() 'Paging Executive IO Page Limit'
+    Private Sub TextBox1_IoText() Handles TextBox1.TextChanged 'Paging Executive IO Page Limit'
         If chekakia Then
             If Me.kryptoncheckbox10.Checked Then
                 If Me.TextBox1.Text = "" Then
@@ -130,7 +130,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox31_Allocation() 'Sparse File Clusters'
+    Private Sub kryptoncheckbox31_Allocation() Handles kryptoncheckbox31.CheckedChanged 'Sparse File Clusters'
         If Me.kryptoncheckbox31.Checked Then
             Me.ComboBox5.Enabled = True
 
@@ -161,7 +161,7 @@ Partial Public Class Form1
     ''' Every index from 0 to 5 only ticks kryptoncheckbox31. The chosen size is read back from
     ''' ComboBox5.Text below. An index of -1 leaves the checkbox as it was.
     ''' </summary>
-    Private Sub ComboBox5_AllocOptions() 'Sparse File Clusters'
+    Private Sub ComboBox5_AllocOptions() Handles ComboBox5.SelectedIndexChanged 'Sparse File Clusters'
         If Me.ComboBox5.SelectedIndex = 0 Then
             Me.kryptoncheckbox31.Checked = True
 
@@ -197,7 +197,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub kryptoncheckbox6_48bit() 'Enable Large ATAPI Hard Drives (48 Bit LBA)'
+    Private Sub kryptoncheckbox6_48bit() Handles kryptoncheckbox6.CheckedChanged 'Enable Large ATAPI Hard Drives (48 Bit LBA)'
         If chekakia Then
             If Me.kryptoncheckbox6.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\atapi\Parameters", "EnableBigLba", "1", RegistryValueKind.DWord)
@@ -212,7 +212,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox20_NTFSlastAccess() 'Disable NTFS last access time updates'
+    Private Sub kryptoncheckbox20_NTFSlastAccess() Handles kryptoncheckbox20.CheckedChanged 'Disable NTFS last access time updates'
         If chekakia Then
             If Me.kryptoncheckbox20.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "NtfsDisableLastAccessUpdate", "1", RegistryValueKind.DWord)
@@ -221,7 +221,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox19_83Filename() 'Disable NTFS 8.3 Format Filename Creation'
+    Private Sub kryptoncheckbox19_83Filename() Handles kryptoncheckbox19.CheckedChanged 'Disable NTFS 8.3 Format Filename Creation'
         If chekakia Then
             If Me.kryptoncheckbox19.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "NtfsDisable8dot3NameCreation", "1", RegistryValueKind.DWord)
@@ -231,7 +231,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub kryptoncheckbox5_ExecPag() 'Keep Drivers & Kernel in Physical Memory'
+    Private Sub kryptoncheckbox5_ExecPag() Handles kryptoncheckbox5.CheckedChanged 'Keep Drivers & Kernel in Physical Memory'
         If chekakia Then
             If Me.kryptoncheckbox5.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "DisablePagingExecutive", "1", RegistryValueKind.DWord)
@@ -240,7 +240,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox4_AutoDlls() 'Automatically clean out unused DLL files +REG'
+    Private Sub kryptoncheckbox4_AutoDlls() Handles kryptoncheckbox4.CheckedChanged 'Automatically clean out unused DLL files +REG'
         If chekakia Then
             If Me.kryptoncheckbox4.Checked = True Then
 
@@ -253,7 +253,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox3_Prefetch() 'Prefetch'
+    Private Sub kryptoncheckbox3_Prefetch() Handles kryptoncheckbox3.CheckedChanged 'Prefetch'
         If chekakia Then
             If Me.kryptoncheckbox3.Checked = True Then
 
@@ -276,7 +276,7 @@ Partial Public Class Form1
     ''' Resets the visible text to the fixed label for the selected index, so the shown text always
     ''' matches the value written below.
     ''' </summary>
-    Private Sub ComboBox8_PrefetchOptions() 'Prefetch'
+    Private Sub ComboBox8_PrefetchOptions() Handles ComboBox8.SelectedIndexChanged 'Prefetch'
         If Me.ComboBox8.SelectedIndex = 0 Then
             Me.ComboBox8.Text = "Application Launch"
 
@@ -302,7 +302,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub kryptoncheckbox9_16bitApp() '16bit App = Separate Memory Space'
+    Private Sub kryptoncheckbox9_16bitApp() Handles kryptoncheckbox9.CheckedChanged '16bit App = Separate Memory Space'
         If chekakia Then
             If Me.kryptoncheckbox9.Checked Then
                 ' No value kind is given, so "yes" and "no" are stored as strings, not as DWORDs.
@@ -313,7 +313,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub kryptoncheckbox18_UltraDMA() '80-Conductor cable detection for Ultra DMA 66 and 100 devices 
+    Private Sub kryptoncheckbox18_UltraDMA() Handles kryptoncheckbox18.CheckedChanged '80-Conductor cable detection for Ultra DMA 66 and 100 devices 
         If chekakia Then
             If Me.kryptoncheckbox18.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Class\{4D36E96A-E325-11CE-BFC1-08002BE10318}\0000", "EnableUDMA66", "1", RegistryValueKind.DWord)
@@ -326,7 +326,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox21_Cmos() 'Prioritize keyboard requests over pending CMOS interrupts
+    Private Sub kryptoncheckbox21_Cmos() Handles kryptoncheckbox21.CheckedChanged 'Prioritize keyboard requests over pending CMOS interrupts
         If chekakia Then
             If Me.kryptoncheckbox21.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\PriorityControl", "IRQ8Priority", "1", RegistryValueKind.DWord)
@@ -344,7 +344,7 @@ Partial Public Class Form1
     ''' The choice itself lives in mft, not in ComboBox6, so it survives the box being unticked and
     ''' ticked again.
     ''' </summary>
-    Private Sub kryptoncheckbox30_MFT() 'MFT Zone Reservation
+    Private Sub kryptoncheckbox30_MFT() Handles kryptoncheckbox30.CheckedChanged 'MFT Zone Reservation
         If Me.kryptoncheckbox30.Checked Then
             Me.ComboBox6.Enabled = True
 
@@ -372,7 +372,7 @@ Partial Public Class Form1
     ''' mft is a String, so these assignments store "1" to "4". Any other index, including -1,
     ''' stores "1".
     ''' </summary>
-    Private Sub ComboBox6_MFTOptions() 'MFT Zone Reservation
+    Private Sub ComboBox6_MFTOptions() Handles ComboBox6.SelectedIndexChanged 'MFT Zone Reservation
         If Me.ComboBox6.SelectedIndex = 0 Then
             mft = 1
 
@@ -409,7 +409,7 @@ Partial Public Class Form1
     ''' Same pattern as the IO page limit: ticking loads secl2 into TextBox2, empty text is written
     ''' as 0, and unticking writes 0. ComboBox1 is only enabled or disabled here.
     ''' </summary>
-    Private Sub kryptoncheckbox17_CpuL2() 'Second level cache size
+    Private Sub kryptoncheckbox17_CpuL2() Handles kryptoncheckbox17.CheckedChanged 'Second level cache size
         If Me.kryptoncheckbox17.Checked Then
             Me.TextBox2.Enabled = True
             Me.ComboBox1.Enabled = True
