@@ -213,6 +213,7 @@ Partial Public Class Form1
         Me.ComboBox1.ForeColor = System.Drawing.Color.Black
         Me.ComboBox1.FormattingEnabled = True
         Me.ComboBox1.IntegralHeight = False
+        Me.ComboBox1.Items.AddRange(New Object() {"Preset 1 - 128 KB", "Preset 2 - 128 KB", "Preset 3 - 256 KB", "Preset 4 - 256 KB", "Preset 5 - 512 KB", "Preset 6 - 256 KB", "Preset 7 - 512 KB", "Preset 8 - 512 KB", "Preset 9 - 1024 KB", "Preset 10 - 2048 KB", "Preset 11 - 1024 KB", "Preset 12 - 2048 KB", "Preset 13 - 4096 KB", "Preset 14 - 2048 KB", "Preset 15 - 4096 KB", "Preset 16 - 2048 KB", "Preset 17 - 4096 KB", "Preset 18 - 4096 KB", "Preset 19 - 8192 KB", "Preset 20 - 8192 KB", "Preset 21 - 8192 KB", "Preset 22 - 512 KB", "Preset 23 - 1024 KB", "Preset 24 - 2048 KB", "Preset 25 - 2048 KB", "Preset 26 - 2048 KB", "Preset 27 - 64 KB", "Preset 28 - 256 KB", "Preset 29 - 256 KB", "Preset 30 - 512 KB", "Preset 31 - 256 KB", "Preset 32 - 1024 KB", "Preset 33 - 2048 KB", "Preset 34 - 1024 KB", "Preset 35 - 512 KB", "Preset 36 - 1024 KB", "Preset 37 - 2048 KB", "Preset 38 - 1024 KB", "Preset 39 - 2048 KB", "Preset 40 - 1024 KB"})
         Me.ComboBox1.Location = New System.Drawing.Point(259, 32)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(203, 24)

@@ -552,6 +552,7 @@ Partial Class Form1
         Me.ComboBox8.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox8.ForeColor = System.Drawing.Color.Black
         Me.ComboBox8.FormattingEnabled = True
+        Me.ComboBox8.Items.AddRange(New Object() {"Application Launch", "Boot", "Application Launch & Boot"})
         Me.ComboBox8.Location = New System.Drawing.Point(169, 212)
         Me.ComboBox8.Name = "ComboBox8"
         Me.ComboBox8.Size = New System.Drawing.Size(184, 24)
@@ -654,6 +655,7 @@ Partial Class Form1
         Me.ComboBox6.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox6.ForeColor = System.Drawing.Color.Black
         Me.ComboBox6.FormattingEnabled = True
+        Me.ComboBox6.Items.AddRange(New Object() {"1 - 12.5% of the volume", "2 - 25% of the volume", "3 - 37.5% of the volume", "4 - 50% of the volume"})
         Me.ComboBox6.Location = New System.Drawing.Point(130, 317)
         Me.ComboBox6.Name = "ComboBox6"
         Me.ComboBox6.Size = New System.Drawing.Size(326, 24)
@@ -667,6 +669,7 @@ Partial Class Form1
         Me.ComboBox5.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox5.ForeColor = System.Drawing.Color.Black
         Me.ComboBox5.FormattingEnabled = True
+        Me.ComboBox5.Items.AddRange(New Object() {"64", "128", "256", "512", "1024", "2048"})
         Me.ComboBox5.Location = New System.Drawing.Point(288, 60)
         Me.ComboBox5.Name = "ComboBox5"
         Me.ComboBox5.Size = New System.Drawing.Size(70, 24)
@@ -731,6 +734,7 @@ Partial Class Form1
         Me.ComboBox2.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox2.ForeColor = System.Drawing.Color.Black
         Me.ComboBox2.FormattingEnabled = True
+        Me.ComboBox2.Items.AddRange(New Object() {"4096", "16384", "65536", "262144", "393216", "0 (default)"})
         Me.ComboBox2.Location = New System.Drawing.Point(288, 29)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.RightToLeft = System.Windows.Forms.RightToLeft.[No]
