@@ -71,6 +71,7 @@ Partial Public Class Form1
         Me.ComboBox3.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox3.ForeColor = System.Drawing.Color.Black
         Me.ComboBox3.FormattingEnabled = True
+        Me.ComboBox3.Items.AddRange(New Object() {"Windows Default", "4096", "8192", "16384", "32768"})
         Me.ComboBox3.Location = New System.Drawing.Point(263, 29)
         Me.ComboBox3.Name = "ComboBox3"
         Me.ComboBox3.Size = New System.Drawing.Size(199, 24)
@@ -80,6 +81,7 @@ Partial Public Class Form1
         Me.ComboBox4.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox4.ForeColor = System.Drawing.Color.Black
         Me.ComboBox4.FormattingEnabled = True
+        Me.ComboBox4.Items.AddRange(New Object() {"Windows Default", "16384", "32768", "65535"})
         Me.ComboBox4.Location = New System.Drawing.Point(263, 59)
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.Size = New System.Drawing.Size(199, 24)
