@@ -31,13 +31,14 @@ Module SystemVisualTests
         Check.Equal(1, Registry.GetValue(key, "Start_ShowControlPanel", Nothing), "as a link")
     End Sub
 
-    Public Sub CdPresetsFillTheirTextBoxes()
+    Public Sub CdPresetsAreWrittenThroughTheirTextBoxes()
         Dim f As Form1 = ShowMainForm()
         f.ComboBox3.SelectedIndex = 3
         f.ComboBox4.SelectedIndex = 3
-        Check.Equal("16384", f.TextBox3.Text, "prefetch size")
-        Check.Equal("65535", f.TextBox4.Text, "cache size")
+        Dim cdfs As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem\CDFS"
+        Check.Equal(16384, Registry.GetValue(cdfs, "Prefetch", Nothing), "prefetch size")
+        Check.Equal(65535, Registry.GetValue(cdfs, "CacheSize", Nothing), "cache size")
         f.ComboBox3.SelectedIndex = 0
-        Check.Equal("0", f.TextBox3.Text, "Windows default")
+        Check.Equal(Nothing, Registry.GetValue(cdfs, "Prefetch", Nothing), "Windows default")
     End Sub
 End Module
