@@ -77,6 +77,7 @@ Partial Class Form1
         Me.ComboBox7.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox7.ForeColor = System.Drawing.Color.Black
         Me.ComboBox7.FormattingEnabled = True
+        Me.ComboBox7.Items.AddRange(New Object() {"Dial-Up Modem (56 Kbps)", "ISDN (64 - 128 Kbps)", "DSL / Cable (up to 2 Mbps)", "DSL / Cable / LAN (over 2 Mbps)"})
         Me.ComboBox7.Location = New System.Drawing.Point(168, 403)
         Me.ComboBox7.Name = "ComboBox7"
         Me.ComboBox7.RightToLeft = System.Windows.Forms.RightToLeft.[No]
