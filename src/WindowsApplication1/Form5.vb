@@ -5,6 +5,16 @@ Imports Microsoft.VisualBasic.FileIO.RecycleOption
 Imports Microsoft.VisualBasic.FileIO.UIOption
 Imports Microsoft.Win32
 
+' Mono's My.Computer.FileSystem.DeleteFile(file, showUI, recycle) deletes a folder of that name,
+' not the file: My.Computer.FileSystem is given the shared members of FileIO.FileSystem, which
+' delete the file, as the Windows My.Computer.FileSystem does.
+Namespace My
+    Partial Class MyComputer
+        Public Shadows ReadOnly Property FileSystem As New Microsoft.VisualBasic.FileIO.FileSystem
+    End Class
+End Namespace
+#Disable Warning BC42025 ' Form5 calls those shared members through My.Computer.FileSystem.
+
 Namespace WindowsApplication1
 Public Class Form5
     Dim sKey As String

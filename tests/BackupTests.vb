@@ -1,0 +1,60 @@
+Imports WindowsApplication1
+
+' The registry backup screen (Form5), driven through its buttons: backup and restore by Regedit,
+' and the link that re-enables the System Restore service.
+Module BackupTests
+
+    Const ServiceKey As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\srservice"
+    Const PlayerKey As String = "HKEY_CURRENT_USER\Software\Microsoft\MediaPlayer\Preferences"
+
+    Public Sub RestoreBringsBackTheBackedUpValue()
+        Dim f As Form5 = BackedUpThenChanged()
+        ClosingDialogs(Sub()
+                           f.Button1.PerformClick()
+                           Dim until As Date = Now.AddSeconds(40)
+                           While f.Timer1.Enabled AndAlso Now < until
+                               Application.DoEvents()
+                               Threading.Thread.Sleep(20)
+                           End While
+                       End Sub)
+        Check.IsTrue(Not f.Timer1.Enabled, "restore ended")
+        Check.Equal(50, StoredValue(PlayerKey, "Volume"), "Volume restored")
+    End Sub
+
+    Public Sub RestoreWithAnArchiveMissingSaysCorruptedAndWritesNothing()
+        Dim f As Form5 = BackedUpThenChanged()
+        IO.File.Delete(Environment.CurrentDirectory & "\backup\HKCU3.rar")
+        Dim boxes As List(Of String) = ClosingDialogs(AddressOf f.Button1.PerformClick)
+        Check.Equal("MzUltimateTweaker", String.Join(", ", boxes), "corrupted-backup message box")
+        Check.IsTrue(Not f.Timer1.Enabled, "no restore started")
+        Check.Equal(10, StoredValue(PlayerKey, "Volume"), "Volume left as changed")
+    End Sub
+
+    Public Sub DisabledRestoreServiceShowsItsLink()
+        Registry.SetValue(ServiceKey, "Start", 4, RegistryValueKind.DWord)
+        Dim f As New Form5()
+        f.Show()
+        Check.IsTrue(f.LinkLabel1.Visible, "link shown for Start 4")
+        Registry.SetValue(ServiceKey, "Start", 2, RegistryValueKind.DWord)
+        Dim g As New Form5()
+        g.Show()
+        Check.IsTrue(Not g.LinkLabel1.Visible, "link hidden for Start 2")
+    End Sub
+
+    ''' <summary>Form5 shown, after its backup of Volume 50, which was then changed to 10.</summary>
+    Private Function BackedUpThenChanged() As Form5
+        SetVolume(50)
+        Dim f As New Form5()
+        f.Show()
+        ClosingDialogs(AddressOf f.Button2.PerformClick)
+        SetVolume(10)
+        Return f
+    End Function
+
+    ''' <summary>Sets the value and writes it to Mono's registry files, where Regedit reads it.</summary>
+    Private Sub SetVolume(ByVal volume As Integer)
+        Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Microsoft\MediaPlayer\Preferences")
+        key.SetValue("Volume", volume)
+        key.Flush()
+    End Sub
+End Module
