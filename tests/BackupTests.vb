@@ -5,6 +5,7 @@ Imports WindowsApplication1
 Module BackupTests
 
     Const ServiceKey As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\srservice"
+    Const RpcKey As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\RpcSs"
     Const PlayerKey As String = "HKEY_CURRENT_USER\Software\Microsoft\MediaPlayer\Preferences"
 
     Public Sub RestoreBringsBackTheBackedUpValue()
@@ -30,12 +31,17 @@ Module BackupTests
         Check.Equal(10, StoredValue(PlayerKey, "Volume"), "Volume left as changed")
     End Sub
 
-    Public Sub DisabledRestoreServiceShowsItsLink()
+    Public Sub DisabledRestoreServiceLinkEnablesBothServices()
         Registry.SetValue(ServiceKey, "Start", 4, RegistryValueKind.DWord)
+        Registry.SetValue(RpcKey, "Start", 4, RegistryValueKind.DWord)
         Dim f As New Form5()
         f.Show()
         Check.IsTrue(f.LinkLabel1.Visible, "link shown for Start 4")
-        Registry.SetValue(ServiceKey, "Start", 2, RegistryValueKind.DWord)
+        Dim click As Reflection.MethodInfo = GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim boxes As List(Of String) = ClosingDialogs(Sub() click.Invoke(f.LinkLabel1, New Object() {New LinkLabelLinkClickedEventArgs(f.LinkLabel1.Links(0))}))
+        Check.Equal("MzUltimateTweaker", String.Join(", ", boxes), "enabled message box")
+        Check.Equal(2, Registry.GetValue(ServiceKey, "Start", Nothing), "srservice Start")
+        Check.Equal(2, Registry.GetValue(RpcKey, "Start", Nothing), "RpcSs Start")
         Dim g As New Form5()
         g.Show()
         Check.IsTrue(Not g.LinkLabel1.Visible, "link hidden for Start 2")

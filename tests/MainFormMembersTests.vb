@@ -47,10 +47,14 @@ Module MainFormMembersTests
         Check.IsTrue(again.kryptoncheckbox117.Checked, "WMI box after restart")
     End Sub
 
-    Public Sub HelpLinkOpensTheBrowserForm()
+    Public Sub TweaksLinkBringsItsPanelToTheFrontAndOpensTheBrowserForm()
         Dim f As Form1 = ShowMainForm()
-        Dim windows As List(Of String) = ClosingDialogs(AddressOf f.KryptonLinkLabel2.PerformClick)
+        Dim windows As List(Of String) = ClosingDialogs(AddressOf f.KryptonLinkLabel5.PerformClick)
         Check.Equal("Gartalin Web Browser", String.Join(", ", windows), "browser form opened and closed")
+        Check.Equal(0, f.KryptonPanel3.Controls.GetChildIndex(f.IntBoost), "Internet Booster panel in front")
+        For Each panel As Control In New Control() {f.SysPanel, f.PerfPanel, f.ServicesPanel, f.VisPanel, f.IntExp, f.MozFirefox, f.WMP, f.OneClickT}
+            Check.IsTrue(f.KryptonPanel3.Controls.GetChildIndex(panel) > 0, panel.Name & " behind it")
+        Next
     End Sub
 
     Public Sub StartupOptimizerWritesItsSettingsAndReports()

@@ -80,6 +80,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub KryptonLinkLabel1_PerfTweaks() Handles KryptonLinkLabel1.LinkClicked
+        PerfPanel.BringToFront()
         ' Every help link uses the same shared browser form. Navigate runs first so the page
         ' starts loading, and ShowDialog then blocks this window until the browser is closed.
         MzWebBrowser.mzWebBrowserForm.mzWebBrowser.Navigate("http://www.perf-blog.example/tweaking-vista-for-extreme-performance-and-stability/")
@@ -87,41 +88,49 @@ Partial Public Class Form1
     End Sub
 
     Private Sub KryptonLinkLabel9_OneClick() Handles KryptonLinkLabel9.LinkClicked
+        OneClickT.BringToFront()
         MzWebBrowser.mzWebBrowserForm.mzWebBrowser.Navigate("http://www.softwareok.de/?goto=RepairIE_OneClick")
         MzWebBrowser.mzWebBrowserForm.ShowDialog()
     End Sub
 
     Private Sub KryptonLinkLabel8_WMP() Handles KryptonLinkLabel8.LinkClicked
+        WMP.BringToFront()
         MzWebBrowser.mzWebBrowserForm.mzWebBrowser.Navigate("http://www.tweak-guides.example/repair-windows-media-player/")
         MzWebBrowser.mzWebBrowserForm.ShowDialog()
     End Sub
 
     Private Sub KryptonLinkLabel7_MozillaFirefox() Handles KryptonLinkLabel7.LinkClicked
+        MozFirefox.BringToFront()
         MzWebBrowser.mzWebBrowserForm.mzWebBrowser.Navigate("http://www.mozilla-europe.org/en/firefox/")
         MzWebBrowser.mzWebBrowserForm.ShowDialog()
     End Sub
 
     Private Sub KryptonLinkLabel6_IntExplorer() Handles KryptonLinkLabel6.LinkClicked
+        IntExp.BringToFront()
         MzWebBrowser.mzWebBrowserForm.mzWebBrowser.Navigate("http://www.microsoft.com/windows/internet-explorer/worldwide-sites.aspx#Asia")
         MzWebBrowser.mzWebBrowserForm.ShowDialog()
     End Sub
 
     Private Sub KryptonLinkLabel5_IntBoo() Handles KryptonLinkLabel5.LinkClicked
+        IntBoost.BringToFront()
         MzWebBrowser.mzWebBrowserForm.mzWebBrowser.Navigate("http://www.howtogeek.com/81082/28-internet-explorer-tweaks-to-speed-improve-your-browsing-security-and-privacy/")
         MzWebBrowser.mzWebBrowserForm.ShowDialog()
     End Sub
 
     Private Sub KryptonLinkLabel4_Visual() Handles KryptonLinkLabel4.LinkClicked
+        VisPanel.BringToFront()
         MzWebBrowser.mzWebBrowserForm.mzWebBrowser.Navigate("http://windows.microsoft.com/en-us/windows7/Effects-and-enhancements-for-Aero-Glass-themes")
         MzWebBrowser.mzWebBrowserForm.ShowDialog()
     End Sub
 
     Private Sub KryptonLinkLabel3_Services() Handles KryptonLinkLabel3.LinkClicked
+        ServicesPanel.BringToFront()
         MzWebBrowser.mzWebBrowserForm.mzWebBrowser.Navigate("http://support.microsoft.com/kb/326215")
         MzWebBrowser.mzWebBrowserForm.ShowDialog()
     End Sub
 
     Private Sub KryptonLinkLabel2_SystemTweaks() Handles KryptonLinkLabel2.LinkClicked
+        SysPanel.BringToFront()
         MzWebBrowser.mzWebBrowserForm.mzWebBrowser.Navigate("http://www.makeuseof.com/tag/10-tweaks-pimp-windows-7-look-and-feel/")
         MzWebBrowser.mzWebBrowserForm.ShowDialog()
     End Sub
