@@ -22,6 +22,15 @@ Module BackupTests
         Check.Equal(50, StoredValue(PlayerKey, "Volume"), "Volume restored")
     End Sub
 
+    Public Sub BackupArchiveHoldsTheExportAloneOverAStaleOne()
+        ' An archive left in the root by an aborted backup, longer than the new one.
+        IO.File.WriteAllBytes("c:\HKCU1.rar", New Byte(99999) {})
+        Dim f As Form5 = BackedUpThenChanged()
+        f.DecompressFile(Environment.CurrentDirectory & "\backup\HKCU1.rar", "player.reg")
+        Dim export As Byte() = IO.File.ReadAllBytes("player.reg")
+        Check.Equal("0A-00", BitConverter.ToString(export, export.Length - 2), "the export's last line break at its end")
+    End Sub
+
     Public Sub RestoreWithAnArchiveMissingSaysCorruptedAndWritesNothing()
         Dim f As Form5 = BackedUpThenChanged()
         IO.File.Delete(Environment.CurrentDirectory & "\backup\HKCU3.rar")
@@ -47,9 +56,13 @@ Module BackupTests
         Check.IsTrue(Not g.LinkLabel1.Visible, "link hidden for Start 2")
     End Sub
 
-    ''' <summary>Form5 shown, after its backup of Volume 50, which was then changed to 10.</summary>
+    ''' <summary>
+    ''' Form5 shown, after its backup of Volume 50, which was then changed to 10; one of the keys it
+    ''' backs up is not there.
+    ''' </summary>
     Private Function BackedUpThenChanged() As Form5
         SetVolume(50)
+        Registry.CurrentUser.DeleteSubKeyTree("Software\Policies\Microsoft\Preferences", False)
         Dim f As New Form5()
         f.Show()
         ClosingDialogs(AddressOf f.Button2.PerformClick)

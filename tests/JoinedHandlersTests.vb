@@ -71,6 +71,9 @@ Module JoinedHandlersTests
         Dim f As Form1 = ShowMainForm()
         f.ComboBox2.SelectedIndex = 1
         Check.Equal(16384, Registry.GetValue(Memory, "IOPageLockLimit", Nothing), "IO page limit")
+        f.TextBox1.Text = "16384x"
+        f.TextBox1.Text = "99999999999"
+        Check.Equal(16384, Registry.GetValue(Memory, "IOPageLockLimit", Nothing), "IO page limit kept for text that is no DWORD")
         f.ComboBox5.SelectedIndex = 5
         Check.Equal(2048, Registry.GetValue(FileSystem, "ContigFileAllocSize", Nothing), "allocation size")
         f.kryptoncheckbox3.Checked = True
@@ -79,6 +82,16 @@ Module JoinedHandlersTests
         f.kryptoncheckbox30.Checked = True
         f.ComboBox6.SelectedIndex = 3
         Check.Equal(4, Registry.GetValue(FileSystem, "NtfsMftZoneReservation", Nothing), "MFT zone")
+    End Sub
+
+    Public Sub UdmaBoxUntickedWithoutItsDeviceKeyRemovesNothing()
+        Const Udma As String = "SYSTEM\CurrentControlSet\Control\Class\{4D36E96A-E325-11CE-BFC1-08002BE10318}\0000"
+        Dim f As Form1 = ShowMainForm()
+        f.kryptoncheckbox18.Checked = True
+        Check.Equal(1, Registry.GetValue("HKEY_LOCAL_MACHINE\" & Udma, "EnableUDMA66", Nothing), "UDMA66 ticked")
+        Registry.LocalMachine.DeleteSubKeyTree(Udma)
+        f.kryptoncheckbox18.Checked = False
+        Check.IsTrue(Registry.LocalMachine.OpenSubKey(Udma) Is Nothing, "no device key made")
     End Sub
 
     Public Sub NothingIsWrittenBeforeTheLoad()

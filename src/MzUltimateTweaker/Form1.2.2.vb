@@ -381,7 +381,6 @@ Partial Public Class Form1
             Args = Microsoft.VisualBasic.Command.Split(" ")
             Bgs = True
             OptimizeWindowsStartup()
-            OptimizeWindowsStartup()
         Else
             ' Filestatus2 receives the whole Builder text, so the messages appended earlier stay
             ' above this line.
@@ -411,7 +410,7 @@ Partial Public Class Form1
         ElseIf e.Cancelled = True Then
             MessageBoxEx.MessageBoxEx("Canceled...", "Canceled", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
-            MessageBoxEx.MessageBoxEx("Canceled...", "Canceled", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBoxEx.MessageBoxEx("Download complete!", "Done", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
 
     End Sub

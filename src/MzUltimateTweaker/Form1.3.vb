@@ -115,14 +115,14 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' Applies the same empty-means-0 rule as the checkbox and combo handlers, so typed edits reach
-    ''' the registry only while the box is ticked.
+    ''' the registry only while the box is ticked. Text that is no 32-bit integer is not written.
     ''' </summary>
     Private Sub TextBox1_IoText() Handles TextBox1.TextChanged 'Paging Executive IO Page Limit'
         If chekakia Then
             If Me.kryptoncheckbox10.Checked Then
                 If Me.TextBox1.Text = "" Then
                     My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "IOPageLockLimit", "0", RegistryValueKind.DWord)
-                Else
+                ElseIf Integer.TryParse(Me.TextBox1.Text, Nothing) Then
                     My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "IOPageLockLimit", Me.TextBox1.Text, RegistryValueKind.DWord)
                 End If
             Else
@@ -248,6 +248,7 @@ Partial Public Class Form1
                 ' Besides the AlwaysUnloadDLL value, a subkey of the same name is created under
                 ' Explorer. Unchecking only sets the value back to 0; the subkey stays.
                 Dim rkey2 As RegistryKey = My.Computer.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\AlwaysUnloadDll")
+                rkey2.Close()
             Else
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer", "AlwaysUnloadDLL", "0", RegistryValueKind.DWord)
             End If
@@ -319,9 +320,9 @@ Partial Public Class Form1
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Class\{4D36E96A-E325-11CE-BFC1-08002BE10318}\0000", "EnableUDMA66", "1", RegistryValueKind.DWord)
             Else
                 ' Unchecking removes EnableUDMA66 instead of writing 0. Unlike the other
-                ' write-then-delete handlers, nothing writes to this key first.
+                ' write-then-delete handlers, nothing writes to this key first, so it may be absent.
                 Using Keyaaa As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Class\{4D36E96A-E325-11CE-BFC1-08002BE10318}\0000", True)
-                    Keyaaa.DeleteValue("EnableUDMA66", False)
+                    If Keyaaa IsNot Nothing Then Keyaaa.DeleteValue("EnableUDMA66", False)
                 End Using
             End If
         End If

@@ -57,10 +57,10 @@ Partial Class Form1
         Me.KryptonLinkLabel17.Name = "KryptonLinkLabel17"
         Me.KryptonLinkLabel17.Size = New System.Drawing.Size(106, 19)
         Me.KryptonLinkLabel17.TabIndex = 1
-        Me.KryptonLinkLabel17.Text = "Services Tweaks"
+        Me.KryptonLinkLabel17.Text = "System Tweaks"
         Me.KryptonLinkLabel17.Values.ExtraText = ""
         Me.KryptonLinkLabel17.Values.Image = CType(resources.GetObject("KryptonLinkLabel17.Values.Image"), System.Drawing.Image)
-        Me.KryptonLinkLabel17.Values.Text = "Services Tweaks"
+        Me.KryptonLinkLabel17.Values.Text = "System Tweaks"
         '
         'KryptonLinkLabel18
         '

@@ -63,11 +63,10 @@ Partial Public Class Form1
 
         If ComboBox8.SelectedIndex = 0 Then
             ComboBox8.Text = "Application Launch"
-        ElseIf ComboBox2.SelectedIndex = 1 Then
-            TextBox8.Text = "Boot"
-        ElseIf ComboBox2.SelectedIndex = 2 Then
-            CheckBox10.Checked = True
-            TextBox1.Text = "Application Launch & Boot"
+        ElseIf ComboBox8.SelectedIndex = 1 Then
+            ComboBox8.Text = "Boot"
+        ElseIf ComboBox8.SelectedIndex = 2 Then
+            ComboBox8.Text = "Application Launch & Boot"
         End If
 
         ' Nothing is written while CheckBox3 is unchecked, except the 0 that marks prefetch as
@@ -132,7 +131,7 @@ Partial Public Class Form1
                 ' OpenSubKey is called with True to get a writable key. DeleteValue with False
                 ' does not throw if the value is already absent.
                 Using MyKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Class\{4D36E96A-E325-11CE-BFC1-08002BE10318}\0000", True)
-                    MyKey.DeleteValue("EnableUDMA66", False) 'Получаем значение по умолчанию (0) 
+                    If MyKey IsNot Nothing Then MyKey.DeleteValue("EnableUDMA66", False) 'Получаем значение по умолчанию (0) 
                 End Using
             End If
         End If

@@ -30,12 +30,13 @@ Public Class Form5
     Dim keyValue As String
     Dim exists As Boolean = False
     ''' <summary>
-    ''' Reads the whole source into memory and writes it gzip-compressed to destinationFile. Throws
-    ''' FileNotFoundException when the source is absent.
+    ''' Reads the whole source into memory and writes it gzip-compressed to destinationFile. A
+    ''' source that is absent, as Regedit leaves for a key that is not there, is first written as
+    ''' an export that holds no key, which restores nothing and is deleted with the other exports.
     ''' </summary>
     Sub CompressFile(ByVal sourceFile As String, ByVal destinationFile As String)
         If Not File.Exists(sourceFile) Then
-            Throw New FileNotFoundException
+            File.WriteAllText(sourceFile, "Windows Registry Editor Version 5.00" & vbCrLf, System.Text.Encoding.Unicode)
         End If
 
         Dim bits() As Byte = Nothing
@@ -51,11 +52,11 @@ Public Class Form5
 
             ' CInt throws OverflowException for a source over Integer.MaxValue bytes, so a single
             ' export must stay under 2 GB.
-            ReDim bits(CInt(src.Length))
+            ReDim bits(CInt(src.Length) - 1)
             Dim Numbytes As Integer = src.Read(bits, 0, bits.Length)
 
-            ' Create a stream to compress to
-            Dsc = New FileStream(destinationFile, FileMode.OpenOrCreate, FileAccess.Write)
+            ' Create a stream to compress to, replacing any longer file left there before
+            Dsc = New FileStream(destinationFile, FileMode.Create, FileAccess.Write)
             zipStream = New GZipStream(Dsc, CompressionMode.Compress, True)
 
             ' Compress from source to destination
@@ -183,6 +184,7 @@ Public Class Form5
             If regKey IsNot Nothing Then
                 'Set it to true if it IS there
                 exists = True
+                regKey.Close()
             End If
         Finally
             My.Computer.Registry.LocalMachine.Close()
@@ -371,21 +373,19 @@ Public Class Form5
                 My.Computer.FileSystem.DeleteFile("c:\HKCU2.rar", OnlyErrorDialogs, DeletePermanently)
                 My.Computer.FileSystem.DeleteFile("c:\HKCU3.rar", OnlyErrorDialogs, DeletePermanently)
                 Form6.ProgressBar1.PerformStep()
-                ' Regedit /s imports without prompting. The nine imports are launched without
-                ' waiting and may run at the same time.
-                Shell("Regedit /s c:\Mz1.reg", AppWinStyle.Hide, False)
-                Shell("Regedit /s c:\Mz2.reg", AppWinStyle.Hide, False)
-                Shell("Regedit /s c:\Mz3.reg", AppWinStyle.Hide, False)
-                Shell("Regedit /s c:\Mz4.reg", AppWinStyle.Hide, False)
-                Shell("Regedit /s c:\Mz5.reg", AppWinStyle.Hide, False)
-                Shell("Regedit /s c:\Mz6.reg", AppWinStyle.Hide, False)
-                Shell("Regedit /s c:\Mz7.reg", AppWinStyle.Hide, False)
-                Shell("Regedit /s c:\Mz8.reg", AppWinStyle.Hide, False)
-                Shell("Regedit /s c:\Mz9.reg", AppWinStyle.Hide, False)
-                ' The imports above run with Wait False, so they are not awaited. The tick handler
-                ' waits through growing intervals (10, 20, ... 490 ms, then 500 ms), about 12.75 s
-                ' in total, before deleting the .reg files. The delay is fixed and does not depend
-                ' on whether regedit has finished.
+                ' Regedit /s imports without prompting. Each import is awaited before the next
+                ' starts, so none is still running when the tick handler deletes the .reg files.
+                Shell("Regedit /s c:\Mz1.reg", AppWinStyle.Hide, True)
+                Shell("Regedit /s c:\Mz2.reg", AppWinStyle.Hide, True)
+                Shell("Regedit /s c:\Mz3.reg", AppWinStyle.Hide, True)
+                Shell("Regedit /s c:\Mz4.reg", AppWinStyle.Hide, True)
+                Shell("Regedit /s c:\Mz5.reg", AppWinStyle.Hide, True)
+                Shell("Regedit /s c:\Mz6.reg", AppWinStyle.Hide, True)
+                Shell("Regedit /s c:\Mz7.reg", AppWinStyle.Hide, True)
+                Shell("Regedit /s c:\Mz8.reg", AppWinStyle.Hide, True)
+                Shell("Regedit /s c:\Mz9.reg", AppWinStyle.Hide, True)
+                ' The tick handler then waits through growing intervals (10, 20, ... 490 ms, then
+                ' 500 ms), about 12.75 s in total, before deleting the .reg files.
                 Timer1.Start()
             Else
                 MsgBox("Τhe Backup file is corrupted")
@@ -435,24 +435,29 @@ Public Class Form5
         ' RpcSs is checked and started before srservice. A missing value reads as "2", so nothing
         ' is started for it in that case.
         Dim keyValue2 As String = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\RpcSs", "Start", "2")
-        If keyValue2 = 4 Then
-            Dim controller As New _
-  ServiceProcess.ServiceController("RpcSs")
-            controller.Start()
+        ' Windows refuses to start a service that its service manager still holds as disabled; the
+        ' Start values written below then start it at the next boot.
+        Try
+            If keyValue2 = 4 Then
+                Dim controller As New _
+      ServiceProcess.ServiceController("RpcSs")
+                controller.Start()
 
-        End If
+            End If
 
-        ' keyValue was read when the form loaded and is not re-read here. A Start value of 3
-        ' (manual) also triggers a start.
-        If keyValue = 4 Then
-            Dim controller As New _
-  ServiceProcess.ServiceController("srservice")
-            controller.Start()
-        ElseIf keyValue = 3 Then
-            Dim controller As New _
-  ServiceProcess.ServiceController("srservice")
-            controller.Start()
-        End If
+            ' keyValue was read when the form loaded and is not re-read here. A Start value of 3
+            ' (manual) also triggers a start.
+            If keyValue = 4 Then
+                Dim controller As New _
+      ServiceProcess.ServiceController("srservice")
+                controller.Start()
+            ElseIf keyValue = 3 Then
+                Dim controller As New _
+      ServiceProcess.ServiceController("srservice")
+                controller.Start()
+            End If
+        Catch ex As InvalidOperationException
+        End Try
         ' The string "2" is stored as a DWord, which sets both services to automatic start.
         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\srservice", "Start", "2", RegistryValueKind.DWord)
         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\RpcSs", "Start", "2", RegistryValueKind.DWord)

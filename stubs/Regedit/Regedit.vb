@@ -1,8 +1,8 @@
 ' Stand-in for the Windows program Regedit, on Mono's registry: does what the program asks of it,
 '     Regedit /e FILE "KEY"   writes KEY and its subkeys to FILE in the .reg text format
 '     Regedit /s FILE         writes the keys and values of such a file into the registry
-' and exits 1 with an error message for anything else. A KEY that is not there is written as the
-' header alone, which imports nothing.
+' and exits 1 with an error message for anything else, or for a KEY that is not there, for which
+' it writes no file, as Windows' Regedit does.
 Module Regedit
 
     Function Main(ByVal args As String()) As Integer
@@ -10,7 +10,8 @@ Module Regedit
             If args.Length = 3 AndAlso args(0).Equals("/e", StringComparison.OrdinalIgnoreCase) Then
                 Dim lines As New List(Of String) From {"Windows Registry Editor Version 5.00"}
                 Dim key As RegistryKey = OpenKey(args(2), False)
-                If key IsNot Nothing Then Export(key, lines)
+                If key Is Nothing Then Throw New ArgumentException("Cannot export " & args(1) & ": there is no key " & args(2) & ".")
+                Export(key, lines)
                 File.WriteAllText(args(1), String.Join(vbCrLf, lines) & vbCrLf, Encoding.Unicode)
             ElseIf args.Length = 2 AndAlso args(0).Equals("/s", StringComparison.OrdinalIgnoreCase) Then
                 Import(File.ReadAllLines(args(1)))
