@@ -31,7 +31,8 @@ Module JoinedHandlersTests
         Check.IsTrue(f.kryptoncheckbox17.Checked, "L2 box ticked")
         Check.Equal(1024, Registry.GetValue(Memory, "SecondLevelDataCache", Nothing), "preset size")
         f.TextBox2.Text = "512"
-        Check.Equal(512, Registry.GetValue(Memory, "SecondLevelDataCache", Nothing), "typed size")
+        f.TextBox2.Text = "512k"
+        Check.Equal(512, Registry.GetValue(Memory, "SecondLevelDataCache", Nothing), "typed size, kept for text that is no DWORD")
     End Sub
 
     Public Sub EmptyCacheSizeWritesZero()

@@ -139,7 +139,7 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' Runs on every keystroke, so each partial entry is written as it is typed. For example,
-    ''' typing 512 writes 5, then 51, then 512.
+    ''' typing 512 writes 5, then 51, then 512. Text that is no 32-bit integer is not written.
     ''' </summary>
     Private Sub TextBox2_CpuText(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
         If chekakia = True Then
@@ -148,7 +148,7 @@ Partial Public Class Form1
                 If TextBox2.Text = "" Then
                     My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", _
                         "SecondLevelDataCache", "0", Microsoft.Win32.RegistryValueKind.DWord)
-                Else
+                ElseIf Integer.TryParse(TextBox2.Text, Nothing) Then
                     My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", _
                       "SecondLevelDataCache", TextBox2.Text, Microsoft.Win32.RegistryValueKind.DWord)
                 End If
