@@ -1,6 +1,6 @@
 Imports MzUltimateTweaker
 
-' The main form's tweak handlers joined to their controls (Form1.3.vb, Form1.4.vb), driven as a user would.
+' The main form's tweak handlers joined to their controls (Form1.Performance.vb, Form1.CpuCdromSystem.vb), driven as a user would.
 Module JoinedHandlersTests
 
     Const Memory As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management"

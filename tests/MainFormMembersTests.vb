@@ -1,6 +1,6 @@
 Imports MzUltimateTweaker
 
-' The buttons, toggles and links of the main form (Form1.2.2.vb), driven as a user would.
+' The buttons, toggles and links of the main form (Form1.vb), driven as a user would.
 Module MainFormMembersTests
 
     Const ProgramKey As String = "HKEY_CURRENT_USER\Software\Gartalin Ultimate Tools\MzUltimateTweaker"
