@@ -142,7 +142,7 @@ Partial Public Class Form1
     ''' typing 512 writes 5, then 51, then 512. Text that is no 32-bit integer is not written.
     ''' </summary>
     Private Sub TextBox2_CpuText(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If kryptoncheckbox17.Checked = True Then
 
                 If TextBox2.Text = "" Then
@@ -165,7 +165,7 @@ Partial Public Class Form1
     ''' writes.
     ''' </summary>
     Private Sub RadioButton1_FBSame(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptonradiobutton1.CheckedChanged
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If kryptonradiobutton1.Checked = True Then
                 ' The string is converted as decimal, so "40" in the handler below stores 40, not
                 ' hexadecimal 0x40.
@@ -175,7 +175,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton2_BMore(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptonradiobutton2.CheckedChanged
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If kryptonradiobutton2.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\PriorityControl", "Win32PrioritySeparation", "40", Microsoft.Win32.RegistryValueKind.DWord)
             End If
@@ -183,7 +183,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton10_Fmore(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptonradiobutton10.CheckedChanged
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If kryptonradiobutton10.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\PriorityControl", "Win32PrioritySeparation", "24", Microsoft.Win32.RegistryValueKind.DWord)
             End If
@@ -191,7 +191,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton3_FBest(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptonradiobutton3.CheckedChanged
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If kryptonradiobutton3.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\PriorityControl", "Win32PrioritySeparation", "38", Microsoft.Win32.RegistryValueKind.DWord)
             End If
@@ -210,7 +210,7 @@ Partial Public Class Form1
     ''' of these take the else branch, which removes Prefetch.
     ''' </summary>
     Private Sub TextBox3_CDPrefetch(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If Val(TextBox3.Text) > 0 Then
                 My.Computer.Registry.SetValue(
                 "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem\CDFS",
@@ -236,7 +236,7 @@ Partial Public Class Form1
     ''' typed, and anything else leaves the value absent.
     ''' </summary>
     Private Sub TextBox4_CdCache(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox4.TextChanged
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If Val(TextBox4.Text) > 0 Then
                 My.Computer.Registry.SetValue(
                 "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem\CDFS",
@@ -270,7 +270,7 @@ Partial Public Class Form1
     ''' Enable is stored as the REG_SZ text "Y" or "N", not as a DWORD.
     ''' </summary>
     Private Sub CheckBox8_BootOptim(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox8.CheckedChanged
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If kryptoncheckbox8.Checked = True Then
                 My.Computer.Registry.SetValue(
                 "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Dfrg\BootOptimizeFunction",
@@ -284,7 +284,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub CheckBox16_HDDidle(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox16.CheckedChanged
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If kryptoncheckbox16.Checked = True Then
                 My.Computer.Registry.SetValue(
                 "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\OptimalLayout",
@@ -308,7 +308,7 @@ Partial Public Class Form1
     Private Sub CheckBox46_ClearType(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox46.CheckedChanged
         ' ClearType is applied to both the current user and HKEY_USERS\.DEFAULT, so the two
         ' profiles always get the same pair of values.
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If kryptoncheckbox46.Checked = True Then
 
 
@@ -361,7 +361,7 @@ Partial Public Class Form1
     '==========================
 
     Private Sub CheckBox15_RebootCrash(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox15.CheckedChanged
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If kryptoncheckbox15.Checked = True Then
                 My.Computer.Registry.SetValue(
                 "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\CrashControl",
@@ -379,7 +379,7 @@ Partial Public Class Form1
     ''' checkbox therefore means the warning is hidden, not shown.
     ''' </summary>
     Private Sub CheckBox13_LowMessage(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox13.CheckedChanged
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If kryptoncheckbox13.Checked = True Then
                 My.Computer.Registry.SetValue(
                 "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer",
@@ -396,7 +396,7 @@ Partial Public Class Form1
     ''' The ElseIf condition is always true when reached, so every change writes either 1 or 0.
     ''' </summary>
     Private Sub CheckBox98_CdAutoplay(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox98.CheckedChanged
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If kryptoncheckbox98.Checked = True Then
                 My.Computer.Registry.SetValue(
                     "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Cdrom",
@@ -415,7 +415,7 @@ Partial Public Class Form1
     ''' so checked means beeps are off.
     ''' </summary>
     Private Sub CheckBox14_Beep(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox14.CheckedChanged
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If kryptoncheckbox14.Checked = True Then
                 My.Computer.Registry.SetValue(
                 "HKEY_CURRENT_USER\Control Panel\Sound",
@@ -443,7 +443,7 @@ Partial Public Class Form1
     ''' EnableQuickReboot is stored as the REG_SZ text "1" or "0", because no value kind is given.
     ''' </summary>
     Private Sub CheckBox12_FastReboot(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox12.CheckedChanged
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If kryptoncheckbox12.Checked = True Then
                 My.Computer.Registry.SetValue(
                 "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion\Winlogon",

@@ -95,13 +95,13 @@ Partial Public Class Form1
     Dim DesktopMng As Integer
     Dim WMILog As Integer
 
-    ''' <summary>Puts the saved state in place, then lets each change write (chekakia).</summary>
+    ''' <summary>Puts the saved state in place, then lets each change write (settingsLoaded).</summary>
     Private Sub Form1_Load() Handles Me.Load
         ReadSavedSettings()
         iopagelimit = CInt(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "IOPageLockLimit", 0))
         secl2 = CStr(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "SecondLevelDataCache", ""))
         mft = CStr(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "NtfsMftZoneReservation", 1))
-        chekakia = True
+        settingsLoaded = True
     End Sub
 
     Private Sub SaveUserLogReg()

@@ -20,7 +20,7 @@ Partial Public Class Form1
     ''' Gate for every registry write in this region. While it is False the handlers only update
     ''' control state.
     ''' </summary>
-    Dim chekakia As Boolean
+    Dim settingsLoaded As Boolean
 
     Private Sub FormMeShown() Handles Me.Shown
         'first time msgbox
@@ -59,9 +59,9 @@ Partial Public Class Form1
             Me.ComboBox2.Enabled = False
             Me.TextBox1.Enabled = False
         End If
-        ' Registry writes happen only while chekakia is True. The Enabled and Text changes above
+        ' Registry writes happen only while settingsLoaded is True. The Enabled and Text changes above
         ' apply either way.
-        If chekakia Then
+        If settingsLoaded Then
             If Me.kryptoncheckbox10.Checked Then
                 ' An empty box is written as 0 rather than as an empty DWORD.
                 If Me.TextBox1.Text = "" Then
@@ -101,7 +101,7 @@ Partial Public Class Form1
             Me.kryptoncheckbox10.Checked = True
             Me.TextBox1.Text = ""
         End If
-        If chekakia Then
+        If settingsLoaded Then
             If Me.kryptoncheckbox10.Checked Then
                 If Me.TextBox1.Text = "" Then
                     My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "IOPageLockLimit", "0", RegistryValueKind.DWord)
@@ -118,7 +118,7 @@ Partial Public Class Form1
     ''' the registry only while the box is ticked. Text that is no 32-bit integer is not written.
     ''' </summary>
     Private Sub TextBox1_IoText() Handles TextBox1.TextChanged 'Paging Executive IO Page Limit'
-        If chekakia Then
+        If settingsLoaded Then
             If Me.kryptoncheckbox10.Checked Then
                 If Me.TextBox1.Text = "" Then
                     My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "IOPageLockLimit", "0", RegistryValueKind.DWord)
@@ -137,7 +137,7 @@ Partial Public Class Form1
         Else
             Me.ComboBox5.Enabled = False
         End If
-        If chekakia Then
+        If settingsLoaded Then
             If Me.kryptoncheckbox31.Checked Then
                 If Me.ComboBox5.Text = "" Then
                     My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "ContigFileAllocSize", "0", RegistryValueKind.DWord)
@@ -181,7 +181,7 @@ Partial Public Class Form1
             Me.kryptoncheckbox31.Checked = True
 
         End If
-        If chekakia Then
+        If settingsLoaded Then
             If Me.kryptoncheckbox31.Checked Then
                 If Me.ComboBox5.Text = "" Then
                     My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "ContigFileAllocSize", "0", RegistryValueKind.DWord)
@@ -198,7 +198,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub kryptoncheckbox6_48bit() Handles kryptoncheckbox6.CheckedChanged 'Enable Large ATAPI Hard Drives (48 Bit LBA)'
-        If chekakia Then
+        If settingsLoaded Then
             If Me.kryptoncheckbox6.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\atapi\Parameters", "EnableBigLba", "1", RegistryValueKind.DWord)
             Else
@@ -213,7 +213,7 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub kryptoncheckbox20_NTFSlastAccess() Handles kryptoncheckbox20.CheckedChanged 'Disable NTFS last access time updates'
-        If chekakia Then
+        If settingsLoaded Then
             If Me.kryptoncheckbox20.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "NtfsDisableLastAccessUpdate", "1", RegistryValueKind.DWord)
             Else
@@ -222,7 +222,7 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub kryptoncheckbox19_83Filename() Handles kryptoncheckbox19.CheckedChanged 'Disable NTFS 8.3 Format Filename Creation'
-        If chekakia Then
+        If settingsLoaded Then
             If Me.kryptoncheckbox19.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "NtfsDisable8dot3NameCreation", "1", RegistryValueKind.DWord)
             Else
@@ -232,7 +232,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub kryptoncheckbox5_ExecPag() Handles kryptoncheckbox5.CheckedChanged 'Keep Drivers & Kernel in Physical Memory'
-        If chekakia Then
+        If settingsLoaded Then
             If Me.kryptoncheckbox5.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "DisablePagingExecutive", "1", RegistryValueKind.DWord)
             Else
@@ -241,7 +241,7 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub kryptoncheckbox4_AutoDlls() Handles kryptoncheckbox4.CheckedChanged 'Automatically clean out unused DLL files +REG'
-        If chekakia Then
+        If settingsLoaded Then
             If Me.kryptoncheckbox4.Checked = True Then
 
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer", "AlwaysUnloadDLL", "1", RegistryValueKind.DWord)
@@ -255,7 +255,7 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub kryptoncheckbox3_Prefetch() Handles kryptoncheckbox3.CheckedChanged 'Prefetch'
-        If chekakia Then
+        If settingsLoaded Then
             If Me.kryptoncheckbox3.Checked = True Then
 
                 ' Index to EnablePrefetcher: 0 writes 1, 1 writes 2, 2 writes 3. With no selection
@@ -287,7 +287,7 @@ Partial Public Class Form1
         ElseIf Me.ComboBox8.SelectedIndex = 2 Then
             Me.ComboBox8.Text = "Application Launch & Boot"
         End If
-        If chekakia Then
+        If settingsLoaded Then
             If Me.kryptoncheckbox3.Checked = True Then
 
                 If Me.ComboBox8.SelectedIndex = 0 Then
@@ -304,7 +304,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub kryptoncheckbox9_16bitApp() Handles kryptoncheckbox9.CheckedChanged '16bit App = Separate Memory Space'
-        If chekakia Then
+        If settingsLoaded Then
             If Me.kryptoncheckbox9.Checked Then
                 ' No value kind is given, so "yes" and "no" are stored as strings, not as DWORDs.
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\WOW", "DefaultSeparateVDM", "yes")
@@ -315,7 +315,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub kryptoncheckbox18_UltraDMA() Handles kryptoncheckbox18.CheckedChanged '80-Conductor cable detection for Ultra DMA 66 and 100 devices 
-        If chekakia Then
+        If settingsLoaded Then
             If Me.kryptoncheckbox18.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Class\{4D36E96A-E325-11CE-BFC1-08002BE10318}\0000", "EnableUDMA66", "1", RegistryValueKind.DWord)
             Else
@@ -328,7 +328,7 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub kryptoncheckbox21_Cmos() Handles kryptoncheckbox21.CheckedChanged 'Prioritize keyboard requests over pending CMOS interrupts
-        If chekakia Then
+        If settingsLoaded Then
             If Me.kryptoncheckbox21.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\PriorityControl", "IRQ8Priority", "1", RegistryValueKind.DWord)
             Else
@@ -353,7 +353,7 @@ Partial Public Class Form1
             Me.ComboBox6.Enabled = False
 
         End If
-        If chekakia Then
+        If settingsLoaded Then
             If Me.kryptoncheckbox30.Checked Then
 
                 ' Falls back to 1 when mft is not above zero. Unchecking also writes 1, so 1 is
@@ -392,7 +392,7 @@ Partial Public Class Form1
 
 
         End If
-        If chekakia Then
+        If settingsLoaded Then
             If Me.kryptoncheckbox30.Checked Then
 
                 If CDbl(mft) > 0 Then
@@ -419,7 +419,7 @@ Partial Public Class Form1
             Me.TextBox2.Enabled = False
             Me.ComboBox1.Enabled = False
         End If
-        If chekakia Then
+        If settingsLoaded Then
             If Me.kryptoncheckbox17.Checked Then
                 If Me.TextBox2.Text = "" Then
                     My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "SecondLevelDataCache", "0", RegistryValueKind.DWord)

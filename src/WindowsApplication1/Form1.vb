@@ -18,9 +18,9 @@ Partial Public Class Form1
     ''' selected, writes nothing.
     ''' </summary>
     Private Sub CheckBox3_Prefetch(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
-        ' Every registry write in this form happens only while chekakia is True. When it is False,
+        ' Every registry write in this form happens only while settingsLoaded is True. When it is False,
         ' a handler changes only control state.
-        If chekakia = True Then
+        If settingsLoaded = True Then
 
             If CheckBox3.Checked = True Then
 
@@ -71,7 +71,7 @@ Partial Public Class Form1
 
         ' Nothing is written while CheckBox3 is unchecked, except the 0 that marks prefetch as
         ' off.
-        If chekakia = True Then
+        If settingsLoaded = True Then
 
             If CheckBox3.Checked = True Then
 
@@ -108,7 +108,7 @@ Partial Public Class Form1
     ''' "yes" or "no", not a number.
     ''' </summary>
     Private Sub CheckBox9_16bitApp(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox9.CheckedChanged
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If CheckBox9.Checked = True Then
                 My.Computer.Registry.SetValue(
                 "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\WOW",
@@ -122,7 +122,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub CheckBox18_UltraDMA(ByVal sender As Object, ByVal e As System.EventArgs)
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If CheckBox18.Checked = True Then
                 My.Computer.Registry.SetValue(
                     "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Class\{4D36E96A-E325-11CE-BFC1-08002BE10318}\0000",
@@ -138,7 +138,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub CheckBox21_Cmos(ByVal sender As Object, ByVal e As System.EventArgs)
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If CheckBox21.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\PriorityControl",
                 "IRQ8Priority", "1", RegistryValueKind.DWord)
@@ -158,7 +158,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' ComboBox6 is enabled or disabled here even while chekakia is False. Only the registry write
+    ''' ComboBox6 is enabled or disabled here even while settingsLoaded is False. Only the registry write
     ''' depends on it.
     ''' </summary>
     Private Sub CheckBox30_MFT(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox30.CheckedChanged
@@ -168,7 +168,7 @@ Partial Public Class Form1
             ComboBox6.Enabled = False
         End If
 
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If CheckBox30.Checked = True Then
                 ' mft is only ever set to a value from 1 through 4 by ComboBox6_MFTOptions. The 1
                 ' in the else branch covers the case where mft was never set.
@@ -181,7 +181,7 @@ Partial Public Class Form1
                 End If
             Else
                 ' Unchecking writes 1 rather than deleting the value, so NtfsMftZoneReservation is
-                ' always present after this handler runs with chekakia True.
+                ' always present after this handler runs with settingsLoaded True.
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", _
                                 "NtfsMftZoneReservation", "1", RegistryValueKind.DWord)
             End If
@@ -211,7 +211,7 @@ Partial Public Class Form1
         Else
             mft = 1
         End If
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If CheckBox30.Checked = True Then
                 If mft > 0 Then
                     My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", _
@@ -241,7 +241,7 @@ Partial Public Class Form1
             ComboBox1.Enabled = False
         End If
 
-        If chekakia = True Then
+        If settingsLoaded = True Then
             If CheckBox17.Checked = True Then
                 ' An empty TextBox2 writes 0 instead of passing "" to SetValue, which cannot
                 ' convert an empty string to a DWORD.
