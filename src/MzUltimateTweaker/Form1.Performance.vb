@@ -151,8 +151,8 @@ Partial Public Class Form1
                 ' Registry.SetValue just above creates the FileSystem key if it is absent, so
                 ' OpenSubKey cannot come back empty here. The net effect of unchecking is that the
                 ' value is removed, not left at 0.
-                Using Keyaaa As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\FileSystem", True)
-                    Keyaaa.DeleteValue("ContigFileAllocSize", False)
+                Using regKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\FileSystem", True)
+                    regKey.DeleteValue("ContigFileAllocSize", False)
                 End Using
             End If
         End If
@@ -190,8 +190,8 @@ Partial Public Class Form1
                 End If
             Else
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "ContigFileAllocSize", "0", RegistryValueKind.DWord)
-                Using Keyaaa As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\FileSystem", True)
-                    Keyaaa.DeleteValue("ContigFileAllocSize", False)
+                Using regKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\FileSystem", True)
+                    regKey.DeleteValue("ContigFileAllocSize", False)
                 End Using
             End If
         End If
@@ -206,8 +206,8 @@ Partial Public Class Form1
                 ' The write of 0 just above makes sure the key exists before it is reopened.
                 ' DeleteValue with False does not throw if the value is already gone, so
                 ' unchecking always ends with EnableBigLba absent.
-                Using Keyaaa As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Services\atapi\Parameters", True)
-                    Keyaaa.DeleteValue("EnableBigLba", False)
+                Using regKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Services\atapi\Parameters", True)
+                    regKey.DeleteValue("EnableBigLba", False)
                 End Using
             End If
         End If
@@ -321,8 +321,8 @@ Partial Public Class Form1
             Else
                 ' Unchecking removes EnableUDMA66 instead of writing 0. Unlike the other
                 ' write-then-delete handlers, nothing writes to this key first, so it may be absent.
-                Using Keyaaa As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Class\{4D36E96A-E325-11CE-BFC1-08002BE10318}\0000", True)
-                    If Keyaaa IsNot Nothing Then Keyaaa.DeleteValue("EnableUDMA66", False)
+                Using regKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Class\{4D36E96A-E325-11CE-BFC1-08002BE10318}\0000", True)
+                    If regKey IsNot Nothing Then regKey.DeleteValue("EnableUDMA66", False)
                 End Using
             End If
         End If
@@ -335,8 +335,8 @@ Partial Public Class Form1
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\PriorityControl", "IRQ8Priority", "0", RegistryValueKind.DWord)
                 ' The same write-then-delete pattern: the key is created first, then IRQ8Priority
                 ' is removed, so the unchecked state is "no value" rather than 0.
-                Using Keyaaa As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\PriorityControl", True)
-                    Keyaaa.DeleteValue("IRQ8Priority", False)
+                Using regKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\PriorityControl", True)
+                    regKey.DeleteValue("IRQ8Priority", False)
                 End Using
             End If
         End If
