@@ -164,7 +164,7 @@ Partial Public Class Form1
     ''' button losing the check and the one gaining it, so only the button that becomes checked
     ''' writes.
     ''' </summary>
-    Private Sub RadioButton1_FBSame(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptonradiobutton1.CheckedChanged
+    Private Sub kryptonradiobutton1_FBSame(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptonradiobutton1.CheckedChanged
         If settingsLoaded = True Then
             If kryptonradiobutton1.Checked = True Then
                 ' The string is converted as decimal, so "40" in the handler below stores 40, not
@@ -174,7 +174,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub RadioButton2_BMore(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptonradiobutton2.CheckedChanged
+    Private Sub kryptonradiobutton2_BMore(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptonradiobutton2.CheckedChanged
         If settingsLoaded = True Then
             If kryptonradiobutton2.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\PriorityControl", "Win32PrioritySeparation", "40", Microsoft.Win32.RegistryValueKind.DWord)
@@ -182,7 +182,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub RadioButton10_Fmore(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptonradiobutton10.CheckedChanged
+    Private Sub kryptonradiobutton10_Fmore(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptonradiobutton10.CheckedChanged
         If settingsLoaded = True Then
             If kryptonradiobutton10.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\PriorityControl", "Win32PrioritySeparation", "24", Microsoft.Win32.RegistryValueKind.DWord)
@@ -190,7 +190,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub RadioButton3_FBest(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptonradiobutton3.CheckedChanged
+    Private Sub kryptonradiobutton3_FBest(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptonradiobutton3.CheckedChanged
         If settingsLoaded = True Then
             If kryptonradiobutton3.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\PriorityControl", "Win32PrioritySeparation", "38", Microsoft.Win32.RegistryValueKind.DWord)
@@ -269,7 +269,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Enable is stored as the REG_SZ text "Y" or "N", not as a DWORD.
     ''' </summary>
-    Private Sub CheckBox8_BootOptim(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox8.CheckedChanged
+    Private Sub kryptoncheckbox8_BootOptim(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox8.CheckedChanged
         If settingsLoaded = True Then
             If kryptoncheckbox8.Checked = True Then
                 My.Computer.Registry.SetValue(
@@ -283,7 +283,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox16_HDDidle(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox16.CheckedChanged
+    Private Sub kryptoncheckbox16_HDDidle(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox16.CheckedChanged
         If settingsLoaded = True Then
             If kryptoncheckbox16.Checked = True Then
                 My.Computer.Registry.SetValue(
@@ -305,7 +305,7 @@ Partial Public Class Form1
     '	Вкладка Отображение
     '==========================
 
-    Private Sub CheckBox46_ClearType(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox46.CheckedChanged
+    Private Sub kryptoncheckbox46_ClearType(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox46.CheckedChanged
         ' ClearType is applied to both the current user and HKEY_USERS\.DEFAULT, so the two
         ' profiles always get the same pair of values.
         If settingsLoaded = True Then
@@ -360,7 +360,7 @@ Partial Public Class Form1
     '	Вкладка Моментальная загрузка
     '==========================
 
-    Private Sub CheckBox15_RebootCrash(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox15.CheckedChanged
+    Private Sub kryptoncheckbox15_RebootCrash(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox15.CheckedChanged
         If settingsLoaded = True Then
             If kryptoncheckbox15.Checked = True Then
                 My.Computer.Registry.SetValue(
@@ -378,7 +378,7 @@ Partial Public Class Form1
     ''' Checked writes 1 under the Policies\Explorer key, which turns the low-disk warning off. The
     ''' checkbox therefore means the warning is hidden, not shown.
     ''' </summary>
-    Private Sub CheckBox13_LowMessage(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox13.CheckedChanged
+    Private Sub kryptoncheckbox13_LowMessage(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox13.CheckedChanged
         If settingsLoaded = True Then
             If kryptoncheckbox13.Checked = True Then
                 My.Computer.Registry.SetValue(
@@ -395,7 +395,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' The ElseIf condition is always true when reached, so every change writes either 1 or 0.
     ''' </summary>
-    Private Sub CheckBox98_CdAutoplay(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox98.CheckedChanged
+    Private Sub kryptoncheckbox98_CdAutoplay(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox98.CheckedChanged
         If settingsLoaded = True Then
             If kryptoncheckbox98.Checked = True Then
                 My.Computer.Registry.SetValue(
@@ -414,7 +414,7 @@ Partial Public Class Form1
     ''' Both values are inverted relative to the checkbox. Checked writes Beep "no" and Beeps "0",
     ''' so checked means beeps are off.
     ''' </summary>
-    Private Sub CheckBox14_Beep(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox14.CheckedChanged
+    Private Sub kryptoncheckbox14_Beep(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox14.CheckedChanged
         If settingsLoaded = True Then
             If kryptoncheckbox14.Checked = True Then
                 My.Computer.Registry.SetValue(
@@ -442,7 +442,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' EnableQuickReboot is stored as the REG_SZ text "1" or "0", because no value kind is given.
     ''' </summary>
-    Private Sub CheckBox12_FastReboot(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox12.CheckedChanged
+    Private Sub kryptoncheckbox12_FastReboot(ByVal sender As Object, ByVal e As System.EventArgs) Handles kryptoncheckbox12.CheckedChanged
         If settingsLoaded = True Then
             If kryptoncheckbox12.Checked = True Then
                 My.Computer.Registry.SetValue(

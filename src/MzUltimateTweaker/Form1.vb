@@ -10,7 +10,7 @@ Partial Public Class Form1
     '________________________________________________________''
     '               AUTO LOG                                 ''
     Private Sub kryptoncheckbox108_Asychronous() Handles kryptoncheckbox108.CheckedChanged
-        ' The value stays 1 or 0. Button3_OptimizeBoot only takes the optimize path when it reads
+        ' The value stays 1 or 0. KryptonButton8_OptimizeBoot only takes the optimize path when it reads
         ' ASYNC = 1.
         If kryptoncheckbox108.Checked = True Then
             ASYNC = 1
@@ -177,7 +177,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The panel toggles handle Click, not CheckedChanged. Setting Checked from code, as
-    ''' Button7_Click does, does not run them.
+    ''' KryptonButton4_Click does, does not run them.
     ''' </summary>
     Private Sub KryptonCheckButton1_StartShutd() Handles KryptonCheckButton1.Click
         If KryptonCheckButton1.Checked = True Then
@@ -247,7 +247,7 @@ Partial Public Class Form1
     ''' returns without waiting for reg, so the flag and SaveUserLogReg change whatever the exit
     ''' code of reg turns out to be.
     ''' </summary>
-    Private Sub Button2_AutoLog() Handles KryptonButton1.Click
+    Private Sub KryptonButton1_AutoLog() Handles KryptonButton1.Click
         ' User Log
         If UserName = False Then
             ' Writing under HKEY_LOCAL_MACHINE needs an elevated process. The /d value is 1 here
@@ -280,7 +280,7 @@ Partial Public Class Form1
     ''' warning is shown and NoClickIe then gets its own check, so the reset can still run or the
     ''' warning can appear a second time.
     ''' </summary>
-    Private Sub Button1_InternetApply() Handles KryptonButton2.Click
+    Private Sub KryptonButton2_InternetApply() Handles KryptonButton2.Click
         If NoClick = True Then
             ' rundll32 is only started here. The success message appears before the reset has
             ' finished.
@@ -300,7 +300,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button4_mozilla() Handles KryptonButton3.Click
+    Private Sub KryptonButton3_Mozilla() Handles KryptonButton3.Click
         If NoClick = True Then
             ' Process.Start throws a Win32Exception if no file by this name can be found.
             Process.Start("mozilla-maintenanceservice", "reset")
@@ -316,7 +316,7 @@ Partial Public Class Form1
     ''' Thread3BackGround is a new foreground thread, so it keeps the process alive until it ends.
     ''' Bgs is assigned before Start, so the value is in place when the thread begins.
     ''' </summary>
-    Private Sub Button7_Click() Handles KryptonButton4.Click
+    Private Sub KryptonButton4_Click() Handles KryptonButton4.Click
         Bgs = False
         Thread3Setting = New Thread(AddressOf Thread3BackGround)
         Me.Thread3Setting.Start()
@@ -340,7 +340,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button13_Click() Handles KryptonButton5.Click
+    Private Sub KryptonButton5_Click() Handles KryptonButton5.Click
         If NoClick = True Then
 
             ' The message is shown before sc is started. Any outcome of the command is never
@@ -358,14 +358,14 @@ Partial Public Class Form1
 
     End Sub
     'window analyse
-    Private Sub Button8_Click() Handles KryptonButton6.Click
+    Private Sub KryptonButton6_Click() Handles KryptonButton6.Click
         ' Funtime2 is disabled before every OptimizeWindowsStartup call in this file.
         Funtime2.Enabled = False
         OptimizeWindowsStartup()
 
     End Sub
     'window adapt
-    Private Sub Button9_Click() Handles KryptonButton7.Click
+    Private Sub KryptonButton7_Click() Handles KryptonButton7.Click
         Bgs = False
         Thread2Setting = New Thread(AddressOf Thread2BackGround)
         Me.Thread2Setting.Start()
@@ -373,7 +373,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button3_OptimizeBoot() Handles KryptonButton8.Click
+    Private Sub KryptonButton8_OptimizeBoot() Handles KryptonButton8.Click
         Funtime2.Enabled = False
         If ((ASYNC = 1)) Then
             ' Splitting on a single space keeps empty entries and breaks quoted arguments apart.
