@@ -90,8 +90,8 @@ Partial Public Class Form1
     Dim ProcessStartInfoUserName As ProcessStartInfo
     Dim ProcessUserName As Process
     Dim ASYNC As Integer
-    Dim FolderSeperate As Integer
-    Dim DisbThub As Integer
+    Dim FolderSeparate As Integer
+    Dim DisableThumbs As Integer
     Dim DesktopMng As Integer
     Dim WMILog As Integer
 
@@ -113,12 +113,12 @@ Partial Public Class Form1
         My.Computer.Registry.SetValue(PoliciesSystem, "RunStartupScriptSync", 1 - ASYNC, RegistryValueKind.DWord)
     End Sub
 
-    Private Sub SaveFolderSeperateReg()
-        My.Computer.Registry.SetValue(ExplorerKey & "\Advanced", "SeparateProcess", FolderSeperate, RegistryValueKind.DWord)
+    Private Sub SaveFolderSeparateReg()
+        My.Computer.Registry.SetValue(ExplorerKey & "\Advanced", "SeparateProcess", FolderSeparate, RegistryValueKind.DWord)
     End Sub
 
     Private Sub disablethumbsreg()
-        My.Computer.Registry.SetValue(ExplorerKey & "\Advanced", "DisableThumbnailCache", DisbThub, RegistryValueKind.DWord)
+        My.Computer.Registry.SetValue(ExplorerKey & "\Advanced", "DisableThumbnailCache", DisableThumbs, RegistryValueKind.DWord)
     End Sub
 
     Private Sub DesktopMngReg()

@@ -9,7 +9,7 @@ Partial Public Class Form1
 
     '________________________________________________________''
     '               AUTO LOG                                 ''
-    Private Sub kryptoncheckbox108_Asychronous() Handles kryptoncheckbox108.CheckedChanged
+    Private Sub kryptoncheckbox108_Asynchronous() Handles kryptoncheckbox108.CheckedChanged
         ' The value stays 1 or 0. KryptonButton8_OptimizeBoot only takes the optimize path when it reads
         ' ASYNC = 1.
         If kryptoncheckbox108.Checked = True Then
@@ -36,28 +36,28 @@ Partial Public Class Form1
     ''' Each of these handlers sets its flag before calling the save routine. The routine takes no
     ''' arguments, so swapping the two lines would save the previous state.
     ''' </summary>
-    Private Sub kryptoncheckbox114_FolderSeperated() Handles kryptoncheckbox114.CheckedChanged
+    Private Sub kryptoncheckbox114_FolderSeparated() Handles kryptoncheckbox114.CheckedChanged
         If kryptoncheckbox114.Checked = True Then
-            FolderSeperate = 1
-            SaveFolderSeperateReg()
+            FolderSeparate = 1
+            SaveFolderSeparateReg()
         Else
-            FolderSeperate = 0
-            SaveFolderSeperateReg()
+            FolderSeparate = 0
+            SaveFolderSeparateReg()
         End If
 
     End Sub
-    Private Sub kryptoncheckbox115_DisableTumbnails() Handles kryptoncheckbox115.CheckedChanged
+    Private Sub kryptoncheckbox115_DisableThumbnails() Handles kryptoncheckbox115.CheckedChanged
         If kryptoncheckbox115.Checked = True Then
-            DisbThub = 1
+            DisableThumbs = 1
             disablethumbsreg()
         Else
-            DisbThub = 0
+            DisableThumbs = 0
             disablethumbsreg()
         End If
 
     End Sub
 
-    Private Sub kryptoncheckbox116_DesktopSeperated() Handles kryptoncheckbox116.CheckedChanged
+    Private Sub kryptoncheckbox116_DesktopSeparated() Handles kryptoncheckbox116.CheckedChanged
         If kryptoncheckbox116.Checked = True Then
             DesktopMng = 1
             DesktopMngReg()
