@@ -5,7 +5,7 @@ Namespace MzUltimateTweaker
 Partial Public Class Form1
     Inherits KryptonForm
 
-    ''' <summary>The program's own key, where FormValue and UserName are kept.</summary>
+    ''' <summary>The program's own key, where FormValue and UserName (the automatic logon flag) are kept.</summary>
     Const ProgramKey As String = "HKEY_CURRENT_USER\Software\Gartalin Ultimate Tools\MzUltimateTweaker"
 
     ''' <summary>
@@ -86,9 +86,9 @@ Partial Public Class Form1
     Const WmiKey As String = "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\WBEM\CIMOM"
 
     ''' <summary>True once automatic logon has been switched on by KryptonButton1.</summary>
-    Dim UserName As Boolean
-    Dim ProcessStartInfoUserName As ProcessStartInfo
-    Dim ProcessUserName As Process
+    Dim AutoLogon As Boolean
+    Dim ProcessStartInfoAutoLogon As ProcessStartInfo
+    Dim ProcessAutoLogon As Process
     Dim ASYNC As Integer
     Dim FolderSeparate As Integer
     Dim DisableThumbs As Integer
@@ -104,8 +104,8 @@ Partial Public Class Form1
         settingsLoaded = True
     End Sub
 
-    Private Sub SaveUserLogReg()
-        My.Computer.Registry.SetValue(ProgramKey, "UserName", UserName)
+    Private Sub SaveAutoLogonReg()
+        My.Computer.Registry.SetValue(ProgramKey, "UserName", AutoLogon)
     End Sub
 
     ''' <summary>Windows runs start-up scripts synchronously while RunStartupScriptSync is 1.</summary>
@@ -135,7 +135,7 @@ Partial Public Class Form1
     ''' its handler sets the flag.
     ''' </summary>
     Private Sub ReadSavedSettings()
-        UserName = CBool(My.Computer.Registry.GetValue(ProgramKey, "UserName", False))
+        AutoLogon = CBool(My.Computer.Registry.GetValue(ProgramKey, "UserName", False))
         kryptoncheckbox108.Checked = CStr(My.Computer.Registry.GetValue(PoliciesSystem, "RunStartupScriptSync", 1)) = "0"
         kryptoncheckbox114.Checked = CStr(My.Computer.Registry.GetValue(ExplorerKey & "\Advanced", "SeparateProcess", 0)) = "1"
         kryptoncheckbox115.Checked = CStr(My.Computer.Registry.GetValue(ExplorerKey & "\Advanced", "DisableThumbnailCache", 0)) = "1"

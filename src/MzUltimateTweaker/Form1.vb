@@ -243,34 +243,34 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' UserName holds the last value written, and each click writes the opposite one. Process.Start
-    ''' returns without waiting for reg, so the flag and SaveUserLogReg change whatever the exit
+    ''' AutoLogon holds the last value written, and each click writes the opposite one. Process.Start
+    ''' returns without waiting for reg, so the flag and SaveAutoLogonReg change whatever the exit
     ''' code of reg turns out to be.
     ''' </summary>
     Private Sub KryptonButton1_AutoLog() Handles KryptonButton1.Click
         ' User Log
-        If UserName = False Then
+        If AutoLogon = False Then
             ' Writing under HKEY_LOCAL_MACHINE needs an elevated process. The /d value is 1 here
             ' and 0 in the other branch.
-            ProcessStartInfoUserName = New ProcessStartInfo("reg", "Add ""HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\System"" /v ""Autologon"" /t REG_DWORD /d ""1""")
-            ProcessStartInfoUserName.CreateNoWindow = True
-            ProcessStartInfoUserName.UseShellExecute = False
-            ProcessStartInfoUserName.WindowStyle = ProcessWindowStyle.Hidden
-            ProcessUserName = New Process()
-            ProcessUserName.StartInfo = ProcessStartInfoUserName
-            ProcessUserName.Start()
-            UserName = True
-            SaveUserLogReg()
+            ProcessStartInfoAutoLogon = New ProcessStartInfo("reg", "Add ""HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\System"" /v ""Autologon"" /t REG_DWORD /d ""1""")
+            ProcessStartInfoAutoLogon.CreateNoWindow = True
+            ProcessStartInfoAutoLogon.UseShellExecute = False
+            ProcessStartInfoAutoLogon.WindowStyle = ProcessWindowStyle.Hidden
+            ProcessAutoLogon = New Process()
+            ProcessAutoLogon.StartInfo = ProcessStartInfoAutoLogon
+            ProcessAutoLogon.Start()
+            AutoLogon = True
+            SaveAutoLogonReg()
         Else
-            ProcessStartInfoUserName = New ProcessStartInfo("reg", "Add ""HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\System"" /v ""Autologon"" /t REG_DWORD /d ""0""")
-            ProcessStartInfoUserName.CreateNoWindow = True
-            ProcessStartInfoUserName.UseShellExecute = False
-            ProcessStartInfoUserName.WindowStyle = ProcessWindowStyle.Hidden
-            ProcessUserName = New Process()
-            ProcessUserName.StartInfo = ProcessStartInfoUserName
-            ProcessUserName.Start()
-            UserName = False
-            SaveUserLogReg()
+            ProcessStartInfoAutoLogon = New ProcessStartInfo("reg", "Add ""HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\System"" /v ""Autologon"" /t REG_DWORD /d ""0""")
+            ProcessStartInfoAutoLogon.CreateNoWindow = True
+            ProcessStartInfoAutoLogon.UseShellExecute = False
+            ProcessStartInfoAutoLogon.WindowStyle = ProcessWindowStyle.Hidden
+            ProcessAutoLogon = New Process()
+            ProcessAutoLogon.StartInfo = ProcessStartInfoAutoLogon
+            ProcessAutoLogon.Start()
+            AutoLogon = False
+            SaveAutoLogonReg()
         End If
 
     End Sub
