@@ -148,7 +148,7 @@ Partial Public Class Form1
     ''' <summary>The optimizer's messages; Filestatus2 shows all of them.</summary>
     Dim Builder As New System.Text.StringBuilder
     ''' <summary>True: OptimizeWindowsStartup does its work on a background thread.</summary>
-    Dim Bgs As Boolean
+    Dim InBackground As Boolean
     ''' <summary>True: the optimizer also writes the performance settings.</summary>
     Dim Perf As Boolean
     Dim Args As String()
@@ -162,7 +162,7 @@ Partial Public Class Form1
     End Property
 
     Private Sub OptimizeWindowsStartup()
-        If Bgs Then
+        If InBackground Then
             Dim worker As New Thread(AddressOf WindowStartup2)
             worker.IsBackground = True
             worker.Start()

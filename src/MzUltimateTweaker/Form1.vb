@@ -314,10 +314,10 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Thread3BackGround is a new foreground thread, so it keeps the process alive until it ends.
-    ''' Bgs is assigned before Start, so the value is in place when the thread begins.
+    ''' InBackground is assigned before Start, so the value is in place when the thread begins.
     ''' </summary>
     Private Sub KryptonButton4_Click() Handles KryptonButton4.Click
-        Bgs = False
+        InBackground = False
         Thread3Setting = New Thread(AddressOf Thread3BackGround)
         Me.Thread3Setting.Start()
         ' These UI changes run straight after Start and do not wait for the thread. Clearing
@@ -366,7 +366,7 @@ Partial Public Class Form1
     End Sub
     'window adapt
     Private Sub KryptonButton7_Click() Handles KryptonButton7.Click
-        Bgs = False
+        InBackground = False
         Thread2Setting = New Thread(AddressOf Thread2BackGround)
         Me.Thread2Setting.Start()
 
@@ -379,7 +379,7 @@ Partial Public Class Form1
             ' Splitting on a single space keeps empty entries and breaks quoted arguments apart.
             ' For example, "a  b" gives {"a", "", "b"}.
             Args = Microsoft.VisualBasic.Command.Split(" ")
-            Bgs = True
+            InBackground = True
             OptimizeWindowsStartup()
         Else
             ' Filestatus2 receives the whole Builder text, so the messages appended earlier stay
@@ -415,12 +415,12 @@ Partial Public Class Form1
 
     End Sub
     ''' <summary>
-    ''' PerfBut2 and PerfBut1 differ only in Bgs, True here and False there. Both set Perf to True,
+    ''' PerfBut2 and PerfBut1 differ only in InBackground, True here and False there. Both set Perf to True,
     ''' and nothing in this file sets it back.
     ''' </summary>
     Private Sub PerfBut2_Click() Handles PerfBut2.Click
         Funtime2.Enabled = False
-        Bgs = True
+        InBackground = True
         Perf = True
         OptimizeWindowsStartup()
 
@@ -428,7 +428,7 @@ Partial Public Class Form1
 
     Private Sub PerfBut1_Click() Handles PerfBut1.Click
         Funtime2.Enabled = False
-        Bgs = False
+        InBackground = False
         Perf = True
         OptimizeWindowsStartup()
 
