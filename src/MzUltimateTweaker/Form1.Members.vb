@@ -145,7 +145,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Start-up optimizer"
-    ''' <summary>The optimizer's messages; Filestatus2 shows all of them.</summary>
+    ''' <summary>The optimizer's messages; ToolStripStatusLabel1 shows all of them.</summary>
     Dim Builder As New System.Text.StringBuilder
     ''' <summary>True: OptimizeWindowsStartup does its work on a background thread.</summary>
     Dim InBackground As Boolean
@@ -154,12 +154,6 @@ Partial Public Class Form1
     Dim Args As String()
     Dim Thread2Setting As Thread
     Dim Thread3Setting As Thread
-
-    Private ReadOnly Property Filestatus2() As ToolStripStatusLabel
-        Get
-            Return ToolStripStatusLabel1
-        End Get
-    End Property
 
     Private Sub OptimizeWindowsStartup()
         If InBackground Then
@@ -188,14 +182,14 @@ Partial Public Class Form1
         Report(message)
     End Sub
 
-    ''' <summary>Adds a message to Builder and shows them all in Filestatus2, on the form's own thread.</summary>
+    ''' <summary>Adds a message to Builder and shows them all in ToolStripStatusLabel1, on the form's own thread.</summary>
     Private Sub Report(ByVal message As String)
         If InvokeRequired Then
             BeginInvoke(New Action(Of String)(AddressOf Report), message)
             Return
         End If
         Builder.Append(message + Microsoft.VisualBasic.vbCrLf)
-        Filestatus2.Text = Builder.ToString
+        ToolStripStatusLabel1.Text = Builder.ToString
     End Sub
 
     Private Sub Thread2BackGround()

@@ -382,10 +382,10 @@ Partial Public Class Form1
             InBackground = True
             OptimizeWindowsStartup()
         Else
-            ' Filestatus2 receives the whole Builder text, so the messages appended earlier stay
+            ' ToolStripStatusLabel1 receives the whole Builder text, so the messages appended earlier stay
             ' above this line.
             Builder.Append("Async Function is disabled" + Microsoft.VisualBasic.vbCrLf)
-            Filestatus2.Text = Builder.ToString
+            ToolStripStatusLabel1.Text = Builder.ToString
             WindowStartup2()
 
         End If
