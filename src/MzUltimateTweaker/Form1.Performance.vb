@@ -28,7 +28,7 @@ Partial Public Class Form1
 
             ' The default "0" means a missing FormValue counts as a first run. A non-numeric
             ' stored value makes CInt throw, and the empty Catch then skips the prompt.
-            Dim count As Integer = CInt(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Gartalin Ultimate Tools\MzUltimateTweaker", "FormValue", "0"))
+            Dim count As Integer = CInt(My.Computer.Registry.GetValue(ProgramKey, "FormValue", "0"))
             If count = 0 Then
                 If MsgBox("This is the first time you are running Gartalin Ultimate Tweaker. It is recommended to take a backup of your registry, before applying any tweaks to your computer. Do you like to take a backup now?", MsgBoxStyle.OkCancel, "Gartalin Registry Backup") = MsgBoxResult.Ok Then
                     'backup registry
@@ -39,7 +39,7 @@ Partial Public Class Form1
         End Try
 
         'set a registry entry for firsttime msgbox check
-        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Gartalin Ultimate Tools\MzUltimateTweaker", "FormValue", "1")
+        My.Computer.Registry.SetValue(ProgramKey, "FormValue", "1")
     End Sub
     ' ################################################
     ' ################################################

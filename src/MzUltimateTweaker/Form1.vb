@@ -375,7 +375,7 @@ Partial Public Class Form1
 
     Private Sub KryptonButton8_OptimizeBoot() Handles KryptonButton8.Click
         Funtime2.Enabled = False
-        If ((ASYNC = 1)) Then
+        If ASYNC = 1 Then
             ' Splitting on a single space keeps empty entries and breaks quoted arguments apart.
             ' For example, "a  b" gives {"a", "", "b"}.
             Args = Microsoft.VisualBasic.Command.Split(" ")
