@@ -17,15 +17,6 @@ End Namespace
 
 Namespace WindowsApplication1
 Public Class Form5
-    Dim sKey As String
-    Dim sKey2 As String
-    Dim sKey3 As String
-    Dim sKey4 As String
-    Dim sKey5 As String
-    Dim skey6 As String
-    Dim skey7 As String
-    Dim skey8 As String
-    Dim skey9 As String
     Dim backdir As String
     Dim keyValue As String
     Dim exists As Boolean = False
@@ -53,7 +44,7 @@ Public Class Form5
             ' CInt throws OverflowException for a source over Integer.MaxValue bytes, so a single
             ' export must stay under 2 GB.
             ReDim bits(CInt(src.Length) - 1)
-            Dim Numbytes As Integer = src.Read(bits, 0, bits.Length)
+            src.Read(bits, 0, bits.Length)
 
             ' Create a stream to compress to, replacing any longer file left there before
             Dsc = New FileStream(destinationFile, FileMode.Create, FileAccess.Write)
@@ -210,32 +201,23 @@ Public Class Form5
         backdir = My.Computer.FileSystem.CurrentDirectory
         My.Computer.FileSystem.CreateDirectory(backdir & "\backup")
         Form6.ProgressBar1.PerformStep()
-        sKey = """HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet"""
         ' Wait True blocks until regedit has written the export, so CompressFile below finds a
         ' complete file. The doubled quotes keep key paths with spaces, such as "Control Panel",
         ' as one argument.
-        Shell("Regedit /e C:\HKLM.REG " + sKey, AppWinStyle.Hide, True)
+        Shell("Regedit /e C:\HKLM.REG ""HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet""", AppWinStyle.Hide, True)
         Form6.ProgressBar1.PerformStep()
-        sKey2 = """HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion"""
-        Shell("Regedit /e C:\HKLMM.REG " + sKey2, AppWinStyle.Hide, True)
+        Shell("Regedit /e C:\HKLMM.REG ""HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion""", AppWinStyle.Hide, True)
         Form6.ProgressBar1.PerformStep()
-        sKey3 = """HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion"""
-        Shell("Regedit /e C:\HKCU.REG " + sKey3, AppWinStyle.Hide, True)
+        Shell("Regedit /e C:\HKCU.REG ""HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion""", AppWinStyle.Hide, True)
         Form6.ProgressBar1.PerformStep()
-        sKey4 = """HKEY_CURRENT_USER\Control Panel"""
-        Shell("Regedit /e C:\HKLMS.REG " + sKey4, AppWinStyle.Hide, True)
+        Shell("Regedit /e C:\HKLMS.REG ""HKEY_CURRENT_USER\Control Panel""", AppWinStyle.Hide, True)
         Form6.ProgressBar1.PerformStep()
-        sKey5 = """HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer"""
-        Shell("Regedit /e C:\HKUS.REG " + sKey5, AppWinStyle.Hide, True)
+        Shell("Regedit /e C:\HKUS.REG ""HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer""", AppWinStyle.Hide, True)
         Form6.ProgressBar1.PerformStep()
-        skey6 = """HKEY_USERS\.DEFAULT\Control Panel"""
-        Shell("Regedit /e C:\HKUSD.REG " + skey6, AppWinStyle.Hide, True)
-        skey7 = """HKEY_CURRENT_USER\Software\Microsoft\MediaPlayer\Preferences"""
-        Shell("Regedit /e C:\HKUMP.REG " + skey7, AppWinStyle.Hide, True)
-        skey8 = """HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\WindowsMediaPlayer"""
-        Shell("Regedit /e C:\HKUWMP.REG " + skey8, AppWinStyle.Hide, True)
-        skey9 = """HKEY_CURRENT_USER\Software\Policies\Microsoft\Preferences"""
-        Shell("Regedit /e C:\HKUMPR.REG " + skey9, AppWinStyle.Hide, True)
+        Shell("Regedit /e C:\HKUSD.REG ""HKEY_USERS\.DEFAULT\Control Panel""", AppWinStyle.Hide, True)
+        Shell("Regedit /e C:\HKUMP.REG ""HKEY_CURRENT_USER\Software\Microsoft\MediaPlayer\Preferences""", AppWinStyle.Hide, True)
+        Shell("Regedit /e C:\HKUWMP.REG ""HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\WindowsMediaPlayer""", AppWinStyle.Hide, True)
+        Shell("Regedit /e C:\HKUMPR.REG ""HKEY_CURRENT_USER\Software\Policies\Microsoft\Preferences""", AppWinStyle.Hide, True)
         Form6.ProgressBar1.PerformStep()
         ' The archives are plain gzip data despite the .rar extension, and DecompressFile expects
         ' that format.
