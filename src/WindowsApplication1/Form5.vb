@@ -141,7 +141,7 @@ Public Class Form5
 
         End Try
     End Sub
-    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LinkLabel1.Visible = False
         backdir = My.Computer.FileSystem.CurrentDirectory
         Dim backdirect As String = backdir & "\backup"
@@ -413,7 +413,7 @@ Public Class Form5
     End Sub
 
 
-    Private Sub Restrore_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+    Private Sub Restore_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         ' RpcSs is checked and started before srservice. A missing value reads as "2", so nothing
         ' is started for it in that case.
         Dim keyValue2 As String = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\RpcSs", "Start", "2")
