@@ -111,7 +111,7 @@ Partial Public Class Form1
         MzWebBrowser.mzWebBrowserForm.ShowDialog()
     End Sub
 
-    Private Sub KryptonLinkLabel5_IntBoo() Handles KryptonLinkLabel5.LinkClicked
+    Private Sub KryptonLinkLabel5_IntBoost() Handles KryptonLinkLabel5.LinkClicked
         IntBoost.BringToFront()
         MzWebBrowser.mzWebBrowserForm.mzWebBrowser.Navigate("http://www.howtogeek.com/81082/28-internet-explorer-tweaks-to-speed-improve-your-browsing-security-and-privacy/")
         MzWebBrowser.mzWebBrowserForm.ShowDialog()
@@ -179,7 +179,7 @@ Partial Public Class Form1
     ''' The panel toggles handle Click, not CheckedChanged. Setting Checked from code, as
     ''' KryptonButton4_Click does, does not run them.
     ''' </summary>
-    Private Sub KryptonCheckButton1_StartShutd() Handles KryptonCheckButton1.Click
+    Private Sub KryptonCheckButton1_StartShutdown() Handles KryptonCheckButton1.Click
         If KryptonCheckButton1.Checked = True Then
             bootBox.Show()
         Else
